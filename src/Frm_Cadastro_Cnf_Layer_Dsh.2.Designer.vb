@@ -1,0 +1,55 @@
+Partial Class Frm_Cadastro_Cnf_Layer_Dsh
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Padrao As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Sts_Barra_Situacao As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Gbx_Dados As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Id As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id As System.Windows.Forms.Label
+    Friend WithEvents Gbx_Cnf_Layer_Dsh_Format As System.Windows.Forms.GroupBox
+    Friend WithEvents Pnl_Plotagem As System.Windows.Forms.Panel
+    Private WithEvents Tgvw_Plotagem As TatukGIS.NDK.WinForms.TGIS_ViewerWnd
+    Friend WithEvents Cbx_Ln_Color As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Ln_OutlineColor As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Ln_OutlineColor As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Ln_Color As System.Windows.Forms.Label
+    Friend WithEvents Gbx_Cnf_Layer_Dsh_Label As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_Lb_Color As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Lb_Color As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Lb_FontColor As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Lb_FontColor As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Ln_Style As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Ln_Style As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Ln_Pattern As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Ln_Pattern As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Ln_OutlineStyle As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Ln_OutlineStyle As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Ln_OutlinePattern As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Ln_OutlinePattern As System.Windows.Forms.ComboBox
+    Friend WithEvents Gbx_Cnf_Layer_Dsh_Format_Line As System.Windows.Forms.GroupBox
+    Friend WithEvents Gbx_Cnf_Layer_Dsh_Format_OutLine As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_Lb_OutlineStyle As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Lb_OutlineStyle As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Lb_Alignment As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Lb_Alignment As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_LbFont_Name As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Lb_Font_Name As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Lb_Position As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Lb_Position As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Ln_Width As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ln_Width As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ln_SmartSize As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ln_SmartSize As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Lb_Field As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Lb_Field As System.Windows.Forms.ComboBox
+    Friend WithEvents Chk_Lb_Visible As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Lb_Allocator As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_Lb_Font_Size As System.Windows.Forms.Label
+End Class
