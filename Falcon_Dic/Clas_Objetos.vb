@@ -74,6 +74,7 @@ Public Module Clas_Objetos
     ''' </summary>
     Public Function Get_Fields_Control(Form As Form, Table_Name As String, Optional Level As Integer = 0, Optional Prefix As String = "",
                                        Optional Visible_Only As Boolean = False) As Control()
+        Fit_Grids_To_Mono(Form)
         Dim By_Column As New Dictionary(Of String, Control)
         For Each Ctrl In All_Controls(Form)
             If Prefix.Length > 0 AndAlso Not Ctrl.Name.StartsWith(Prefix, StringComparison.OrdinalIgnoreCase) Then Continue For
@@ -86,6 +87,27 @@ Public Module Clas_Objetos
         Return Get_Columns(Table_Name).AsEnumerable().Select(Function(Row) CStr(Row("COLUMN_NAME")).ToLower()).
                Where(Function(Column) By_Column.ContainsKey(Column)).Select(Function(Column) By_Column(Column)).ToArray()
     End Function
+
+    ''' <summary>
+    ''' Mono's DataGridView, asked to auto-size its columns while they are cleared and added again,
+    ''' sizes the new-row line before giving it cells and fails. The forms rebuild their grids
+    ''' after clearing the rows and set the auto-size again afterwards, so clearing the rows turns
+    ''' it off here.
+    ''' </summary>
+    Private ReadOnly Fitted_Grids As New Runtime.CompilerServices.ConditionalWeakTable(Of DataGridView, Object)
+
+    Private Sub Fit_Grids_To_Mono(Form As Form)
+        For Each Grid In All_Controls(Form).OfType(Of DataGridView)()
+            SyncLock Fitted_Grids
+                Dim Fitted As Object = Nothing
+                If Fitted_Grids.TryGetValue(Grid, Fitted) Then Continue For
+                Fitted_Grids.Add(Grid, Nothing)
+            End SyncLock
+            AddHandler Grid.Rows.CollectionChanged, Sub(sender, e)
+                                                        If e.Action = ComponentModel.CollectionChangeAction.Refresh Then Grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                                                    End Sub
+        Next
+    End Sub
 
     Private Function Depth(Ctrl As Control, Form As Form) As Integer
         Dim Count As Integer = 0

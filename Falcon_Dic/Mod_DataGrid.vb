@@ -17,6 +17,8 @@ Public Module Mod_DataGrid
                                  Get_View_Or_Table(Table_Name) & If(Where.Trim.Length > 0, " WHERE " & Where, "") &
                                  " ORDER BY " & If(If(Order_By, "").Trim.Length > 0, Order_By, "`id`"))
         For Each Grid In Grids
+            ' Columns rebuilt while auto-sizing break Mono's new-row line (see Fit_Grids_To_Mono).
+            Grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             Grid.Rows.Clear()
             Grid.Columns.Clear()
             For Each Column As DataColumn In Rows.Columns

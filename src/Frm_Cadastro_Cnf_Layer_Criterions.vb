@@ -232,7 +232,20 @@ Public Class Frm_Cadastro_Cnf_Layer_Criterions
         istr_operator = sender.text
     End Sub
     Private Sub Btn_Condition_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Operator_And.Click, Btn_Operator_Or.Click
-        istr_condition = sender.text
+        ' The captions "E" and "OU" join the next entry to the filter as SQL's AND and OR.
+        istr_condition = If(sender Is Btn_Operator_And, "AND", "OR")
+    End Sub
+
+    Private Sub Value_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Value_Text.TextChanged, Rbt_True.CheckedChanged, Dtp_Value.ValueChanged
+        ' The value control changed last gives the value of the next entry: a quoted text or date, or 1/0.
+        istr_value_filter = If(sender Is Dtp_Value, "'" & Dtp_Value.Value.ToString("yyyy-MM-dd") & "'", If(sender Is Txt_Value_Text, "'" & Txt_Value_Text.Text.Replace("'", "''") & "'", If(Rbt_True.Checked, "1", "0")))
+    End Sub
+
+    Private Sub Txt_Id_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Id.LostFocus, Txt_Id_Cnf_Layer.LostFocus
+        ' Leaving a code box looks the code up: the record's own, or the layer's.
+        If ibln_control_search AndAlso sender.Enabled AndAlso CDbl(IIf(IsNumeric(sender.Text), sender.Text, 0)) > 0 Then
+            If sender Is Txt_Id Then Localizar(CDbl(sender.Text)) Else Search_Sub_Table_LostFocus(Me, sender, Get_Control_Fields_Sub_Tables(Me, sender.Name, True, "", True, True, False, False, ""), "", "")
+        End If
     End Sub
 
     Private Sub Btn_Undo_Filter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Undo_Filter.Click
@@ -249,8 +262,9 @@ Public Class Frm_Cadastro_Cnf_Layer_Criterions
     Private Sub Btn_Add_Filter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Add_Filter.Click
         ' An entry needs both a column and an operator. Otherwise nothing is added, but the text
         ' is still redrawn.
+        ' After the first entry each one starts with its And/Or (AND when none was picked).
         If istr_column_name.Trim.Length > 0 AndAlso istr_operator.Trim.Length > 0 Then
-            istr_command.Add(istr_column_name & " " & istr_operator & " " & istr_value_filter)
+            istr_command.Add(If(istr_command.Count > 0, " " & If(istr_condition.Length > 0, istr_condition, "AND") & " ", "") & istr_column_name & " " & istr_operator & " " & istr_value_filter)
         End If
         Upd_Txt_Filter()
     End Sub
@@ -266,8 +280,8 @@ Public Class Frm_Cadastro_Cnf_Layer_Criterions
     End Sub
 
     ''' <summary>
-    ''' Entries are joined with no separator. For example, "a = 1" and "b &gt; 2" show as "a = 1b
-    ''' &gt; 2".
+    ''' Entries are joined as they stand; each after the first carries its own And/Or. For example,
+    ''' "a = 1" and " OR b &gt; 2" show as "a = 1 OR b &gt; 2".
     ''' </summary>
     Private Sub Upd_Txt_Filter()
         Txt_Filter.Clear()
