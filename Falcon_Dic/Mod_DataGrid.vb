@@ -17,7 +17,9 @@ Public Module Mod_DataGrid
                                  Get_View_Or_Table(Table_Name) & If(Where.Trim.Length > 0, " WHERE " & Where, "") &
                                  " ORDER BY " & If(If(Order_By, "").Trim.Length > 0, Order_By, "`id`"))
         For Each Grid In Grids
-            ' Columns rebuilt while auto-sizing break Mono's new-row line (see Fit_Grids_To_Mono).
+            ' A loaded grid lists the rows alone, with no new-row line (Mono shows one even on a
+            ' read-only grid). Columns rebuilt while auto-sizing fail in Mono (see Fit_Grids_To_Mono).
+            Grid.AllowUserToAddRows = False
             Grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             Grid.Rows.Clear()
             Grid.Columns.Clear()

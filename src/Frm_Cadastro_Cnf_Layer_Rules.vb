@@ -398,14 +398,15 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
                 ' Only the last row of the grid can be removed, so conditions are deleted from the
                 ' end backwards. The message turns plural when two or more rows follow. With rows
                 ' 0 to 4, index 2 gives "existem outros registros posteriores" and index 3 gives
-                ' the singular form.
-                If .CurrentRow.Index < .Rows.GetLastRow(DataGridViewElementStates.None) Then
+                ' the singular form. The last row is the last visible one: Mono's GetLastRow(None)
+                ' gives -1.
+                If .CurrentRow.Index < .Rows.GetLastRow(DataGridViewElementStates.Visible) Then
                     ' If the current row is not the last row, display an error message
                     MessageBox.Show("Você não pode excluir este registro, por que existe" &
-                                    IIf(.CurrentRow.Index + 1 < .Rows.GetLastRow(DataGridViewElementStates.None), "m", "") & " outro" &
-                                    IIf(.CurrentRow.Index + 1 < .Rows.GetLastRow(DataGridViewElementStates.None), "s", "") & " registro" &
-                                    IIf(.CurrentRow.Index + 1 < .Rows.GetLastRow(DataGridViewElementStates.None), "s", "") & " posterior" &
-                                    IIf(.CurrentRow.Index + 1 < .Rows.GetLastRow(DataGridViewElementStates.None), "es", "") &
+                                    IIf(.CurrentRow.Index + 1 < .Rows.GetLastRow(DataGridViewElementStates.Visible), "m", "") & " outro" &
+                                    IIf(.CurrentRow.Index + 1 < .Rows.GetLastRow(DataGridViewElementStates.Visible), "s", "") & " registro" &
+                                    IIf(.CurrentRow.Index + 1 < .Rows.GetLastRow(DataGridViewElementStates.Visible), "s", "") & " posterior" &
+                                    IIf(.CurrentRow.Index + 1 < .Rows.GetLastRow(DataGridViewElementStates.Visible), "es", "") &
                                     " a este!", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Else
                     ' Verificação de integridade referencial
