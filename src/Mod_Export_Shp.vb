@@ -57,6 +57,8 @@ Public Module Mod_Export_Shp
 
                 If String.Compare(ext_shp.ToLower(), ".shp") = 0 Then
 
+                    ' The coordinate system written beside the shapefile (.prj).
+                    Cs_Type()
 
                     layer = New TGIS_LayerSHP()
                     shapeType = TGIS_ShapeType.Point

@@ -40,8 +40,8 @@ Namespace TatukGIS.NDK.WinForms
         Public Property CS As TGIS_CSCoordinateSystem
 
         Public Function Execute(Current As TGIS_CSCoordinateSystem) As DialogResult
-            Using Dialog As New Form With {.Text = "Sistema de coordenadas", .Width = 480, .Height = 200, .StartPosition = FormStartPosition.CenterScreen}
-                Dim Txt_Wkt As New TextBox With {.Multiline = True, .Dock = DockStyle.Fill, .Text = If(Current Is Nothing, "", Current.WKT)}
+            Using Dialog As New Form With {.Name = "Frm_CSSystem", .Text = "Sistema de coordenadas", .Width = 480, .Height = 200, .StartPosition = FormStartPosition.CenterScreen}
+                Dim Txt_Wkt As New TextBox With {.Name = "Txt_Wkt", .Multiline = True, .Dock = DockStyle.Fill, .Text = If(Current Is Nothing, "", Current.WKT)}
                 Dim Btn_Ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Bottom}
                 Dim Btn_Cancel As New Button With {.Text = "Cancelar", .DialogResult = DialogResult.Cancel, .Dock = DockStyle.Bottom}
                 Dialog.Controls.AddRange({Txt_Wkt, Btn_Ok, Btn_Cancel})
