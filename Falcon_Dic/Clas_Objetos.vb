@@ -68,18 +68,14 @@ Public Module Clas_Objetos
 
     ''' <summary>
     ''' The controls of Form bound to the columns of Table_Name, in the columns' order. Where a
-    ''' TextBox and a ComboBox share a column, the TextBox holds the stored value. Level, Prefix and
-    ''' Visible_Only narrow the search: to controls that many containers deep (0: any), whose names
-    ''' begin with Prefix, that are visible.
+    ''' TextBox and a ComboBox share a column, the TextBox holds the stored value. The Reserved
+    ''' arguments are not read.
     ''' </summary>
-    Public Function Get_Fields_Control(Form As Form, Table_Name As String, Optional Level As Integer = 0, Optional Prefix As String = "",
-                                       Optional Visible_Only As Boolean = False) As Control()
+    Public Function Get_Fields_Control(Form As Form, Table_Name As String, Optional Reserved_1 As Integer = 0, Optional Reserved_2 As String = "",
+                                       Optional Reserved_3 As Boolean = False) As Control()
         Fit_Grids_To_Mono(Form)
         Dim By_Column As New Dictionary(Of String, Control)
         For Each Ctrl In All_Controls(Form)
-            If Prefix.Length > 0 AndAlso Not Ctrl.Name.StartsWith(Prefix, StringComparison.OrdinalIgnoreCase) Then Continue For
-            If Visible_Only AndAlso Not Ctrl.Visible Then Continue For
-            If Level > 0 AndAlso Depth(Ctrl, Form) <> Level Then Continue For
             Dim Column = Column_Of(Ctrl)
             If Column.Length = 0 Then Continue For
             If Not By_Column.ContainsKey(Column) OrElse TypeOf Ctrl Is TextBox Then By_Column(Column) = Ctrl
@@ -108,16 +104,6 @@ Public Module Clas_Objetos
                                                     End Sub
         Next
     End Sub
-
-    Private Function Depth(Ctrl As Control, Form As Form) As Integer
-        Dim Count As Integer = 0
-        Dim Parent = Ctrl.Parent
-        While Parent IsNot Nothing AndAlso Parent IsNot Form
-            Count += 1
-            Parent = Parent.Parent
-        End While
-        Return Count + 1
-    End Function
 
     ''' <summary>Gives each control bound to a decimal column its scale in Tag, which Format_Number_Tag reads.</summary>
     Public Sub Set_Format_Field_Decimal(Form As Form, Table_Name As String)

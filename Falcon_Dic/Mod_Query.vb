@@ -108,22 +108,22 @@ Public Module Mod_Query
     End Function
 
     ''' <summary>
-    ''' Saves the form's bound fields to Table_Name: a new record when Id is 0 (its id is then shown
-    ''' in Txt_Id), else an update of that record. Returns 1 when saved, 2 when Id is a deactivated
-    ''' record (nothing saved), -1 on failure (the error is shown unless Silent). Records who saved it
-    ''' and when. Ctrls gives the fields instead of the form's own, Excluded leaves some out.
+    ''' Saves the form's bound fields (or Ctrls) to Table_Name: a new, active record when Id is 0
+    ''' (its id is then shown in Txt_Id), else an update of that record. Returns 1 when saved, 2
+    ''' when Id is a deactivated record (nothing saved), -1 on failure (the error is shown unless
+    ''' Silent). Records who saved it and when. The Reserved arguments are not read.
     ''' </summary>
     Public Function Save(Form As Form, Table_Name As String, Id As Double, Optional Silent As Boolean = False, Optional Ctrls() As Control = Nothing,
-                         Optional Excluded() As Control = Nothing, Optional Extra_Columns() As String = Nothing, Optional Extra_Values() As Object = Nothing,
-                         Optional Criterion As String = "", Optional Data_Base As String = "", Optional Sub_Tables As Boolean = False) As Integer
+                         Optional Reserved_1 As Object = Nothing, Optional Reserved_2 As Object = Nothing, Optional Reserved_3 As Object = Nothing,
+                         Optional Reserved_4 As String = "", Optional Data_Base As String = "", Optional Reserved_5 As Boolean = False) As Integer
         Try
             Dim Table As String = Quote_Name(Table_Name)
             Dim Columns = Get_Columns(Table_Name, Data_Base)
             If Id > 0 Then
-                Dim Active = Get_DataTable("SELECT * FROM " & Table & " WHERE `id` = @p0", Id)
-                If Active.Rows.Count = 0 Then
+                Dim Current = Get_DataTable("SELECT * FROM " & Table & " WHERE `id` = @p0", Id)
+                If Current.Rows.Count = 0 Then
                     Id = 0
-                ElseIf Active.Columns.Contains("ativo") AndAlso Not CBool(Active.Rows(0)("ativo")) Then
+                ElseIf Current.Columns.Contains("ativo") AndAlso Not CBool(Current.Rows(0)("ativo")) Then
                     Return 2
                 End If
             End If
@@ -131,25 +131,24 @@ Public Module Mod_Query
             Dim Values As New List(Of Object)
             For Each Ctrl In If(Ctrls, Get_Fields_Control(Form, Table_Name))
                 Dim Column = Column_Of(Ctrl)
-                If Audit_Columns.Contains(Column) OrElse (Excluded IsNot Nothing AndAlso Excluded.Contains(Ctrl)) Then Continue For
+                If Audit_Columns.Contains(Column) Then Continue For
                 Names.Add(Column)
                 Values.Add(Stored_Value(Ctrl, Columns.AsEnumerable().First(Function(Row) CStr(Row("COLUMN_NAME")).ToLower() = Column)))
             Next
-            For Index As Integer = 0 To If(Extra_Columns, {}).Length - 1
-                Names.Add(Extra_Columns(Index))
-                Values.Add(Extra_Values(Index))
-            Next
+            If Id = 0 AndAlso Columns.AsEnumerable().Any(Function(Row) CStr(Row("COLUMN_NAME")) = "ativo") Then
+                Names.Add("ativo")
+                Values.Add(1)
+            End If
+            Dim Fields As Integer = Names.Count
             Values.Add(Clas_Main.User_Login)
-            Dim User As String = "@p" & (Values.Count - 1)
             If Id > 0 Then
                 Values.Add(Id)
-                Execute("UPDATE " & Table & " SET " & String.Join(", ", Names.Select(Function(Name, Index) Quote_Name(Name) & " = @p" & Index)) &
-                        If(Names.Count > 0, ", ", "") & "`dt_movimentacao` = NOW(), `ds_usuario` = " & User & " WHERE `id` = @p" & (Values.Count - 1), Values.ToArray())
+                Execute("UPDATE " & Table & " SET " & String.Join("", Names.Select(Function(Name, Index) Quote_Name(Name) & " = @p" & Index & ", ")) &
+                        "`dt_movimentacao` = NOW(), `ds_usuario` = @p" & Fields & " WHERE `id` = @p" & (Fields + 1), Values.ToArray())
             Else
-                If Columns.AsEnumerable().Any(Function(Row) CStr(Row("COLUMN_NAME")) = "ativo") Then Names.Add("ativo") : Values.Insert(Names.Count - 1, 1) : User = "@p" & (Values.Count - 1)
-                Id = Insert("INSERT INTO " & Table & " (" & String.Join(", ", Names.Select(AddressOf Quote_Name)) & If(Names.Count > 0, ", ", "") &
-                            "`dt_cadastro`, `dt_movimentacao`, `ds_usuario`) VALUES (" & String.Join(", ", Names.Select(Function(Name, Index) "@p" & Index)) &
-                            If(Names.Count > 0, ", ", "") & "NOW(), NOW(), " & User & ")", Values.ToArray())
+                Id = Insert("INSERT INTO " & Table & " (" & String.Join("", Names.Select(Function(Name) Quote_Name(Name) & ", ")) &
+                            "`dt_cadastro`, `dt_movimentacao`, `ds_usuario`) VALUES (" & String.Join("", Names.Select(Function(Name, Index) "@p" & Index & ", ")) &
+                            "NOW(), NOW(), @p" & Fields & ")", Values.ToArray())
                 For Each Box In Form.Controls.Find("Txt_Id", True)
                     Box.Text = Id.ToString()
                 Next
