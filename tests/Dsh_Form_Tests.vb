@@ -3,27 +3,16 @@ Imports Falcon_Dic
 ''' <summary>
 ''' The symbology form: its preview viewer, combos, defaults, colours, lookups and typing rules.
 ''' </summary>
-<TestFixture, Apartment(ApartmentState.STA)>
+<TestFixture>
 Public Class Dsh_Form_Tests
+    Inherits Host_Tests
 
-    Private Main As Host.Forms_List_Main
     Private Form As Form
 
     <SetUp>
     Public Sub Open()
-        Reset_Database()
         Scalar("INSERT INTO cnf_layer_rules (id_cnf_layer, descricao, ativo) VALUES (2, 'Regra De Tipos', 1), (1, 'Regra De Postes', 1), (1, 'Postes Antigos', 1)")
-        Main = New Host.Forms_List_Main("")
         Form = Open_Form(Main, "Btn_Cadastro_Cnf_Layer_Dsh")
-    End Sub
-
-    <TearDown>
-    Public Sub Close()
-        For Each Owned In Main.OwnedForms
-            Owned.Close()
-        Next
-        Main.Close()
-        Main.Dispose()
     End Sub
 
     Private Function Box(Name As String) As TextBox

@@ -143,3 +143,26 @@ Public Class Dialogs
         Ticker.Dispose()
     End Sub
 End Class
+
+''' <summary>Tests run from the host's main window over a fresh database.</summary>
+<Apartment(ApartmentState.STA)>
+Public MustInherit Class Host_Tests
+
+    Protected Main As Host.Forms_List_Main
+
+    <SetUp>
+    Public Sub Open_Host()
+        Reset_Database()
+        Main = New Host.Forms_List_Main("")
+    End Sub
+
+    <TearDown>
+    Public Sub Close_Host()
+        For Each Owned In Main.OwnedForms
+            Owned.Close()
+        Next
+        Main.Close()
+        Main.Dispose()
+    End Sub
+
+End Class

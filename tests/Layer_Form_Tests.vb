@@ -3,26 +3,15 @@ Imports Falcon_Plg
 ''' <summary>
 ''' Opening forms through Mod_Forms.Call_Form from the host, and the record jobs of the Layer form.
 ''' </summary>
-<TestFixture, Apartment(ApartmentState.STA)>
+<TestFixture>
 Public Class Layer_Form_Tests
+    Inherits Host_Tests
 
-    Private Main As Host.Forms_List_Main
     Private Form As Form
 
     <SetUp>
     Public Sub Open()
-        Reset_Database()
-        Main = New Host.Forms_List_Main("")
         Form = Open_Form(Main, "Btn_Cadastro_Cnf_Layer")
-    End Sub
-
-    <TearDown>
-    Public Sub Close()
-        For Each Owned In Main.OwnedForms
-            Owned.Close()
-        Next
-        Main.Close()
-        Main.Dispose()
     End Sub
 
     Private Function Id() As String

@@ -1,26 +1,15 @@
 ''' <summary>
 ''' The Rules form: the header, the layer table's lookup columns, their values and the conditions.
 ''' </summary>
-<TestFixture, Apartment(ApartmentState.STA)>
+<TestFixture>
 Public Class Rules_Form_Tests
+    Inherits Host_Tests
 
-    Private Main As Host.Forms_List_Main
     Private Form As Form
 
     <SetUp>
     Public Sub Open()
-        Reset_Database()
-        Main = New Host.Forms_List_Main("")
         Form = Open_Form(Main, "Btn_Cadastro_Cnf_Layer_Rules")
-    End Sub
-
-    <TearDown>
-    Public Sub Close()
-        For Each Owned In Main.OwnedForms
-            Owned.Close()
-        Next
-        Main.Close()
-        Main.Dispose()
     End Sub
 
     ''' <summary>The form's grid of that field name (Carregar renames Dwg_Values after its table).</summary>

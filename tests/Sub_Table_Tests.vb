@@ -2,25 +2,9 @@
 ''' The layer picker inside the Rules form (the same framework serves Criterions and Dsh), and the
 ''' Criterions form's filter.
 ''' </summary>
-<TestFixture, Apartment(ApartmentState.STA)>
+<TestFixture>
 Public Class Sub_Table_Tests
-
-    Private Main As Host.Forms_List_Main
-
-    <SetUp>
-    Public Sub Open()
-        Reset_Database()
-        Main = New Host.Forms_List_Main("")
-    End Sub
-
-    <TearDown>
-    Public Sub Close()
-        For Each Owned In Main.OwnedForms
-            Owned.Close()
-        Next
-        Main.Close()
-        Main.Dispose()
-    End Sub
+    Inherits Host_Tests
 
     Private Function Layer_Shown(Form As Form) As String
         Return Ctl(Of TextBox)(Form, "Txt_Id_Cnf_Layer").Text & " " & Ctl(Of TextBox)(Form, "Txt_Ds_Cnf_Layer").Text
