@@ -56,6 +56,19 @@ Public Class Layer_Form_Tests
     End Sub
 
     <Test>
+    Public Sub A_Save_That_Fails_Shows_The_Error_And_Stores_Nothing()
+        Tool(Form, "Tsp_Barra_Opcoes_Tsb_Novo").PerformClick()
+        Ctl(Of TextBox)(Form, "Txt_Descricao").Text = "Ruas"
+        Ctl(Of TextBox)(Form, "Txt_Ordem").Text = "primeira"
+        Using Answers As New Dialogs()
+            Tool(Form, "Tsp_Barra_Opcoes_Tsb_Salvar").PerformClick()
+            Assert.That(Answers.Messages.Single(), Does.StartWith("Erro ao salvar"))
+        End Using
+        Assert.That(Scalar("SELECT COUNT(*) FROM cnf_layer"), [Is].EqualTo(3))
+        Assert.That(Tool(Form, "Tsp_Barra_Opcoes_Tsb_Novo").Text, [Is].EqualTo("&Cancelar"), "still editing")
+    End Sub
+
+    <Test>
     Public Sub A_Typed_Code_Is_Found_On_Leave_And_An_Unknown_One_Resets_To_Zero()
         Type_And_Leave(Ctl(Of TextBox)(Form, "Txt_Id"), "2")
         Assert.That(Ctl(Of TextBox)(Form, "Txt_Descricao").Text, [Is].EqualTo("Tipos De Poste"))
