@@ -243,7 +243,7 @@ Public Module Clas_Objetos
 
     ''' <summary>The name of the listed colour of a stored TGIS number; "" when no listed colour has it.</summary>
     Public Function Get_Name_Color_TgisColor_To_DrawingColor(Tgis_Color As String) As String
-        Dim Argb As Integer = CInt(CLng(Tgis_Color) - If(CLng(Tgis_Color) > Integer.MaxValue, &H100000000L, 0))
+        Dim Argb As Integer = Get_DrawingColor(Tgis_Color).ToArgb()
         For Each Name In Color_Names(False)
             If Color.FromName(Name).ToArgb() = Argb Then Return Name
         Next

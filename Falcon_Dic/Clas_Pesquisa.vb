@@ -47,12 +47,7 @@ Public Module Clas_Pesquisa
             Dim Btn_Ok As New Button With {.Text = "&OK", .Dock = DockStyle.Bottom}
             Controls.Add(Dwg_Rows)
             Controls.Add(Btn_Ok)
-            For Each Column As DataColumn In Rows.Columns
-                Dwg_Rows.Columns.Add(Column.ColumnName, Column.ColumnName)
-            Next
-            For Each Row As DataRow In Rows.Rows
-                Dwg_Rows.Rows.Add(Row.ItemArray)
-            Next
+            Fill_Grid(Dwg_Rows, Rows)
             AddHandler Btn_Ok.Click, Sub() Pick()
             AddHandler Dwg_Rows.CellDoubleClick, Sub() Pick()
             AddHandler KeyDown, Sub(sender, e)

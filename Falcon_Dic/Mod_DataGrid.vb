@@ -21,14 +21,19 @@ Public Module Mod_DataGrid
             ' read-only grid). Columns rebuilt while auto-sizing fail in Mono (see Fit_Grids_To_Mono).
             Grid.AllowUserToAddRows = False
             Grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
-            Grid.Rows.Clear()
-            Grid.Columns.Clear()
-            For Each Column As DataColumn In Rows.Columns
-                Grid.Columns.Add(Column.ColumnName, Column.ColumnName)
-            Next
-            For Each Row As DataRow In Rows.Rows
-                Grid.Rows.Add(Row.ItemArray)
-            Next
+            Fill_Grid(Grid, Rows)
+        Next
+    End Sub
+
+    ''' <summary>Shows the rows in the grid, a column for each of theirs.</summary>
+    Friend Sub Fill_Grid(Grid As DataGridView, Rows As DataTable)
+        Grid.Rows.Clear()
+        Grid.Columns.Clear()
+        For Each Column As DataColumn In Rows.Columns
+            Grid.Columns.Add(Column.ColumnName, Column.ColumnName)
+        Next
+        For Each Row As DataRow In Rows.Rows
+            Grid.Rows.Add(Row.ItemArray)
         Next
     End Sub
 

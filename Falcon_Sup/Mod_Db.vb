@@ -12,48 +12,43 @@ Public Module Mod_Db
         Return Setting.ConnectionString
     End Function
 
-    Private Function New_Command(Connection As MySqlConnection, Sql As String, Values() As Object) As MySqlCommand
-        Dim Command As New MySqlCommand(Sql, Connection)
-        For Index As Integer = 0 To Values.Length - 1
-            Command.Parameters.AddWithValue("@p" & Index, If(Values(Index), DBNull.Value))
-        Next
-        Return Command
+    ''' <summary>Runs the command of Sql and Values on a connection of its own.</summary>
+    Private Function Run(Of T)(Sql As String, Values() As Object, Action As Func(Of MySqlCommand, T)) As T
+        Using Connection As New MySqlConnection(Connection_String())
+            Connection.Open()
+            Dim Command As New MySqlCommand(Sql, Connection)
+            For Index As Integer = 0 To Values.Length - 1
+                Command.Parameters.AddWithValue("@p" & Index, If(Values(Index), DBNull.Value))
+            Next
+            Return Action(Command)
+        End Using
     End Function
 
     Public Function Get_DataTable(Sql As String, ParamArray Values() As Object) As DataTable
-        Using Connection As New MySqlConnection(Connection_String())
-            Connection.Open()
-            Using Reader = New_Command(Connection, Sql, Values).ExecuteReader()
-                Dim Table As New DataTable
-                Table.Load(Reader)
-                Return Table
-            End Using
-        End Using
+        Return Run(Sql, Values, Function(Command)
+                                    Dim Table As New DataTable
+                                    Using Reader = Command.ExecuteReader()
+                                        Table.Load(Reader)
+                                    End Using
+                                    Return Table
+                                End Function)
     End Function
 
     ''' <summary>Runs a statement and returns the rows it touched.</summary>
     Public Function Execute(Sql As String, ParamArray Values() As Object) As Integer
-        Using Connection As New MySqlConnection(Connection_String())
-            Connection.Open()
-            Return New_Command(Connection, Sql, Values).ExecuteNonQuery()
-        End Using
+        Return Run(Sql, Values, Function(Command) Command.ExecuteNonQuery())
     End Function
 
     ''' <summary>Runs an insert and returns the id it gave the new row.</summary>
     Public Function Insert(Sql As String, ParamArray Values() As Object) As Long
-        Using Connection As New MySqlConnection(Connection_String())
-            Connection.Open()
-            Dim Command = New_Command(Connection, Sql, Values)
-            Command.ExecuteNonQuery()
-            Return Command.LastInsertedId
-        End Using
+        Return Run(Sql, Values, Function(Command)
+                                    Command.ExecuteNonQuery()
+                                    Return Command.LastInsertedId
+                                End Function)
     End Function
 
     Public Function Get_Scalar(Sql As String, ParamArray Values() As Object) As Object
-        Using Connection As New MySqlConnection(Connection_String())
-            Connection.Open()
-            Return New_Command(Connection, Sql, Values).ExecuteScalar()
-        End Using
+        Return Run(Sql, Values, Function(Command) Command.ExecuteScalar())
     End Function
 
     ''' <summary>Quotes a table or column name with backticks, whether or not it came quoted.</summary>
