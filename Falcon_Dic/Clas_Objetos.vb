@@ -109,7 +109,7 @@ Public Module Clas_Objetos
     Public Sub Set_Format_Field_Decimal(Form As Form, Table_Name As String)
         Dim Columns = Get_Columns(Table_Name)
         For Each Ctrl In Get_Fields_Control(Form, Table_Name)
-            Dim Row = Columns.AsEnumerable().First(Function(Column) CStr(Column("COLUMN_NAME")).ToLower() = Column_Of(Ctrl))
+            Dim Row = Column_Row(Columns, Column_Of(Ctrl))
             If {"decimal", "double", "float"}.Contains(CStr(Row("DATA_TYPE"))) Then Ctrl.Tag = If(IsDBNull(Row("NUMERIC_SCALE")), 2, CInt(Row("NUMERIC_SCALE")))
         Next
     End Sub
@@ -316,7 +316,7 @@ Public Module Clas_Objetos
     End Sub
 
     Friend Function Has_Column(Table_Name As String, Column_Name As String) As Boolean
-        Return Get_Columns(Table_Name).AsEnumerable().Any(Function(Row) CStr(Row("COLUMN_NAME")).ToLower() = Column_Name)
+        Return Column_Row(Get_Columns(Table_Name), Column_Name) IsNot Nothing
     End Function
 
 #End Region

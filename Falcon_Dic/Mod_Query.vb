@@ -42,7 +42,6 @@ Public Module Mod_Query
         Try
             If Ctrls Is Nothing Then Ctrls = Get_Fields_Control(Form, Table_Name.Replace("`", ""))
             Dim Row = Find_Row("*", Quote_Name(Table_Name), Id, If(Criterion, ""), Navigate)
-            Dim Columns = Get_Columns(Table_Name)
             For Each Ctrl In Ctrls
                 Dim Column = Column_Of(Ctrl)
                 Show_Value(Ctrl, If(Row Is Nothing OrElse Not Row.Table.Columns.Contains(Column), Nothing, Row(Column)))
@@ -133,9 +132,9 @@ Public Module Mod_Query
                 Dim Column = Column_Of(Ctrl)
                 If Audit_Columns.Contains(Column) Then Continue For
                 Names.Add(Column)
-                Values.Add(Stored_Value(Ctrl, Columns.AsEnumerable().First(Function(Row) CStr(Row("COLUMN_NAME")).ToLower() = Column)))
+                Values.Add(Stored_Value(Ctrl, Column_Row(Columns, Column)))
             Next
-            If Id = 0 AndAlso Columns.AsEnumerable().Any(Function(Row) CStr(Row("COLUMN_NAME")) = "ativo") Then
+            If Id = 0 AndAlso Column_Row(Columns, "ativo") IsNot Nothing Then
                 Names.Add("ativo")
                 Values.Add(1)
             End If
@@ -223,13 +222,13 @@ Public Module Mod_Query
     ''' </summary>
     Public Function Save_Det(Panel As Control, Table_Name As String, Master_Id As Object, Optional Data_Base As String = "", Optional Silent As Boolean = False) As Integer
         Dim Columns = Get_Columns(Table_Name, Data_Base)
-        Dim Fields = All_Controls(Panel).Where(Function(Ctrl) Columns.AsEnumerable().Any(Function(Row) CStr(Row("COLUMN_NAME")).ToLower() = Column_Of(Ctrl))).ToList()
+        Dim Fields = All_Controls(Panel).Where(Function(Ctrl) Column_Row(Columns, Column_Of(Ctrl)) IsNot Nothing).ToList()
         If CDbl(IIf(IsNumeric(Master_Id), Master_Id, 0)) <= 0 OrElse Fields.Any(Function(Ctrl) Ctrl.Text.Trim.Length = 0) Then
             If Not Silent Then MessageBox.Show("Escolha a coluna, o operador e o valor antes de incluir.", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return 0
         End If
         Try
-            Dim Values = Fields.Select(Function(Ctrl) Stored_Value(Ctrl, Columns.AsEnumerable().First(Function(Row) CStr(Row("COLUMN_NAME")).ToLower() = Column_Of(Ctrl)))).ToList()
+            Dim Values = Fields.Select(Function(Ctrl) Stored_Value(Ctrl, Column_Row(Columns, Column_Of(Ctrl)))).ToList()
             Values.Add(Clas_Main.User_Login)
             Insert("INSERT INTO " & Quote_Name(Table_Name) & " (" & String.Join(", ", Fields.Select(Function(Ctrl) Quote_Name(Column_Of(Ctrl)))) &
                    ", `dt_cadastro`, `dt_movimentacao`, `ds_usuario`) VALUES (" & String.Join(", ", Fields.Select(Function(Ctrl, Index) "@p" & Index)) &

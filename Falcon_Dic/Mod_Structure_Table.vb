@@ -22,6 +22,11 @@ Public Module Mod_Structure_Table
                              "WHERE TABLE_SCHEMA = " & Schema & " AND TABLE_NAME = @p1 ORDER BY ORDINAL_POSITION", Data_Base, Bare(Table_Name))
     End Function
 
+    ''' <summary>The row of Get_Columns for that column (any case); Nothing when the table has none.</summary>
+    Friend Function Column_Row(Columns As DataTable, Column_Name As String) As DataRow
+        Return Columns.AsEnumerable().FirstOrDefault(Function(Row) CStr(Row("COLUMN_NAME")).ToLower() = Column_Name.ToLower())
+    End Function
+
     ''' <summary>The table's column names, in their order, joined by commas.</summary>
     Public Function Get_Columns_Name(Table_Name As String, Optional Data_Base As String = "") As String
         Return String.Join(",", Get_Columns(Table_Name, Data_Base).AsEnumerable().Select(Function(Row) CStr(Row("COLUMN_NAME"))))
