@@ -1,6 +1,7 @@
 ' Replacement of the TatukGIS GIS SDK's vector layers (which can't be had here). A layer holds its
 ' shapes as NetTopologySuite features; the shapefile format itself is handed on to the
-' NetTopologySuite.IO.Esri.Shapefile package. A layer without a Path keeps its shapes in memory.
+' NetTopologySuite.IO.Esri.Shapefile package. A layer without a Path keeps its shapes in memory, and
+' a KML layer keeps its shapes in memory only: it writes no KML file.
 Imports NetTopologySuite.Features
 Imports NetTopologySuite.Geometries
 Imports NetTopologySuite.IO.Esri
@@ -79,74 +80,13 @@ Namespace TatukGIS.NDK
         End Sub
     End Class
 
-    ''' <summary>A layer over a KML document.</summary>
+    ''' <summary>A KML layer; it keeps its shapes in memory only and writes no file.</summary>
     Public Class TGIS_LayerKML
         Inherits TGIS_LayerVector
 
-        ''' <summary>Takes Layer's shapes as ImportLayer does; with a Path they are written there as KML.</summary>
+        ''' <summary>Takes Layer's shapes into this layer as ImportLayer does, in memory.</summary>
         Public Sub ExportLayer(Layer As TGIS_LayerVector, Extent As TGIS_Extent, Shape_Type As TGIS_ShapeType, Scope As String, Truncate_Attributes As Boolean)
             ImportLayer(Layer, Extent, Shape_Type, Scope, Truncate_Attributes)
-        End Sub
-
-        Protected Overrides Sub Write_File()
-            Using Writer = Xml.XmlWriter.Create(Path, New Xml.XmlWriterSettings With {.Indent = True})
-                Writer.WriteStartElement("kml", "http://www.opengis.net/kml/2.2")
-                Writer.WriteStartElement("Document")
-                For Each Shape In Shapes
-                    Writer.WriteStartElement("Placemark")
-                    If Shape.Attributes IsNot Nothing AndAlso Shape.Attributes.Count > 0 Then
-                        Writer.WriteStartElement("ExtendedData")
-                        For Each Field In Shape.Attributes.GetNames()
-                            Writer.WriteStartElement("Data")
-                            Writer.WriteAttributeString("name", Field)
-                            Writer.WriteElementString("value", Convert.ToString(Shape.Attributes(Field), Globalization.CultureInfo.InvariantCulture))
-                            Writer.WriteEndElement()
-                        Next
-                        Writer.WriteEndElement()
-                    End If
-                    Write_Geometry(Writer, Shape.Geometry)
-                    Writer.WriteEndElement()
-                Next
-                Writer.WriteEndElement()
-                Writer.WriteEndElement()
-            End Using
-        End Sub
-
-        Private Shared Sub Write_Geometry(Writer As Xml.XmlWriter, Geometry As Geometry)
-            Select Case True
-                Case TypeOf Geometry Is Point
-                    Writer.WriteStartElement("Point")
-                    Write_Coordinates(Writer, Geometry.Coordinates)
-                Case TypeOf Geometry Is LineString
-                    Writer.WriteStartElement("LineString")
-                    Write_Coordinates(Writer, Geometry.Coordinates)
-                Case TypeOf Geometry Is Polygon
-                    Dim Area = DirectCast(Geometry, Polygon)
-                    Writer.WriteStartElement("Polygon")
-                    Write_Ring(Writer, "outerBoundaryIs", Area.Shell)
-                    For Each Hole In Area.Holes
-                        Write_Ring(Writer, "innerBoundaryIs", Hole)
-                    Next
-                Case Else
-                    Writer.WriteStartElement("MultiGeometry")
-                    For Index As Integer = 0 To Geometry.NumGeometries - 1
-                        Write_Geometry(Writer, Geometry.GetGeometryN(Index))
-                    Next
-            End Select
-            Writer.WriteEndElement()
-        End Sub
-
-        Private Shared Sub Write_Ring(Writer As Xml.XmlWriter, Boundary As String, Ring As LineString)
-            Writer.WriteStartElement(Boundary)
-            Writer.WriteStartElement("LinearRing")
-            Write_Coordinates(Writer, Ring.Coordinates)
-            Writer.WriteEndElement()
-            Writer.WriteEndElement()
-        End Sub
-
-        Private Shared Sub Write_Coordinates(Writer As Xml.XmlWriter, Coordinates() As Coordinate)
-            Writer.WriteElementString("coordinates", String.Join(" ", Coordinates.Select(
-                Function(Point) Point.X.ToString(Globalization.CultureInfo.InvariantCulture) & "," & Point.Y.ToString(Globalization.CultureInfo.InvariantCulture))))
         End Sub
     End Class
 
