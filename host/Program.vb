@@ -29,7 +29,9 @@ Public Class Forms_List_Main
     Public Sub New(Shapefile As String)
         Name = "Forms_List_Main"
         Text = "Falcon"
-        ClientSize = New Size(640, 360)
+        ' The main window of the GIS application takes the screen, so the forms centred on it lie on it.
+        StartPosition = FormStartPosition.Manual
+        Bounds = Screen.PrimaryScreen.WorkingArea
         Controls.Add(Lst_Forms)
         Controls.Add(Tgvw_Mapa)
         Dim Buttons As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 70}
