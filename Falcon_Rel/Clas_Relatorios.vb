@@ -5,7 +5,7 @@ Public Module Clas_Relatorios
 
     ''' <summary>
     ''' A print preview of the records of Table_Name (through its view when there is one): model 1
-    ''' lists each record on a line, its columns side by side, under the table's comment, on as
+    ''' lists each record on a row, its columns side by side, under the table's comment, on as
     ''' many A4 pages as it takes. The pages are drawn here, so no printer needs to be installed.
     ''' </summary>
     Public Sub Print_Cadastro_Falcon_Tipo_Modelo(Form As Form, Table_Name As String, Model As Integer)
@@ -29,11 +29,15 @@ Public Module Clas_Relatorios
                     Canvas.DrawString(Columns(Index).ColumnName, Body, Brushes.Black, Margin.Left + Index * Width, Y)
                 Next
                 Y += Line * 1.5F
-                While Next_Row < Rows.Rows.Count AndAlso Y + Line <= Margin.Bottom
+                While Next_Row < Rows.Rows.Count
+                    Dim Cells = Columns.Select(Function(Column) Rows.Rows(Next_Row)(Column).ToString()).ToList()
+                    ' The row takes its tallest cell as wrapped in its column's width.
+                    Dim Height = Math.Max(Line, Cells.Max(Function(Cell) Canvas.MeasureString(Cell, Body, New SizeF(Width, Margin.Height)).Height))
+                    If Y + Height > Margin.Bottom Then Exit While
                     For Index As Integer = 0 To Columns.Count - 1
-                        Canvas.DrawString(Rows.Rows(Next_Row)(Columns(Index)).ToString(), Body, Brushes.Black, New RectangleF(Margin.Left + Index * Width, Y, Width, Line))
+                        Canvas.DrawString(Cells(Index), Body, Brushes.Black, New RectangleF(Margin.Left + Index * Width, Y, Width, Height))
                     Next
-                    Y += Line
+                    Y += Height
                     Next_Row += 1
                 End While
             End Using
