@@ -5,8 +5,8 @@ Imports TatukGIS.NDK.WinForms
 
 ''' <summary>
 ''' The host program's part, and no more: a main window that opens the plug-in's forms through
-''' Mod_Forms.Call_Form and keeps the list of the forms open, a map viewer with the shapefile given
-''' on the command line, and its exports.
+''' Mod_Forms.Call_Form and keeps the list of the forms open, a map viewer with a layer over the
+''' shapefile given on the command line (or an empty one), and its exports.
 ''' </summary>
 Public Module Program
 
@@ -43,7 +43,8 @@ Public Class Forms_List_Main
             AddHandler Item.Click, AddressOf Button_Click
             Buttons.Controls.Add(Item)
         Next
-        If Shapefile.Length > 0 Then Tgvw_Mapa.Add(New TGIS_LayerSHP With {.Path = Shapefile})
+        ' Without a shapefile the layer has no Path and keeps its shapes in memory.
+        Tgvw_Mapa.Add(New TGIS_LayerSHP With {.Path = Shapefile})
     End Sub
 
     Private Sub Button_Click(sender As Object, e As EventArgs)
