@@ -52,14 +52,14 @@ Public Class Frm_Cadastro_Cnf_Layer
         ' Efetua toda inicialização dos objetos do metodo 
         Dim ThrInitialize As New Threading.Thread( _
                 Sub()
-                    ' Runs off the UI thread, so ICtrl_Fields_Control_Search stays Nothing until
-                    ' this returns. Localizar passes the array as it stands, including the call
-                    ' made from Load.
+                    ' New waits for this, so ICtrl_Fields_Control_Search is set before Load and
+                    ' no control is walked while the UI thread runs.
                     Initialize_Controls()
                 End Sub)
         ' A background thread does not keep the process alive if the form closes first.
         ThrInitialize.IsBackground = True
         ThrInitialize.Start()
+        ThrInitialize.Join()
     End Sub
 
     '-------------------------------------------------------------------------------------

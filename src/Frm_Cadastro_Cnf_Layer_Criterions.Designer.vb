@@ -752,7 +752,7 @@ Partial Class Frm_Cadastro_Cnf_Layer_Criterions
         'Dtp_Value
         Me.Dtp_Value.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Dtp_Value.CustomFormat = "dd/MM/yyyy hh:mm:ss"
+        Me.Dtp_Value.CustomFormat = "dd/MM/yyyy HH:mm:ss"
         Me.Dtp_Value.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Dtp_Value.Location = New System.Drawing.Point(52, 3)
         Me.Dtp_Value.Name = "Dtp_Value"

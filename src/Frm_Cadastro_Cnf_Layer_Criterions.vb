@@ -43,11 +43,12 @@ Public Class Frm_Cadastro_Cnf_Layer_Criterions
             istr_criterion_owner = IIf(IsNothing(Parameters_Forms.Criterion_Owner), "", Parameters_Forms.Criterion_Owner)
         End If
 
-        ' The control list used by Localizar is built on this thread, not on the UI thread.
-        ' IsBackground lets the process exit without waiting for it.
+        ' The control list used by Localizar is built on this thread, and New waits for it, so
+        ' the list is ready before Load and no control is walked while the UI thread runs.
         Dim TI_Form As New Threading.Thread(AddressOf Initialize_Controls)
         TI_Form.IsBackground = True
         TI_Form.Start()
+        TI_Form.Join()
     End Sub
 
     Private Sub Initialize_Controls()

@@ -50,11 +50,12 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
 
         ' Inicializar os controles 
         Dim Ts As Threading.Thread = New Threading.Thread(AddressOf Initialize_Controls)
-        ' The lookup controls are built on a worker thread, so ICtrl_Fields_Control_Search can
-        ' still be Nothing while Load runs. IsBackground keeps this thread from holding the
-        ' process open after the form closes.
+        ' The lookup controls are built on a worker thread, and New waits for it, so
+        ' ICtrl_Fields_Control_Search is set before Load and no control is walked while the UI
+        ' thread runs.
         Ts.IsBackground = True
         Ts.Start()
+        Ts.Join()
     End Sub
 #End Region
 

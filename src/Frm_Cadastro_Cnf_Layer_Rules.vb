@@ -12,7 +12,7 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
     Private istr_Table_Name As String = String.Empty                            'Tabela principal do formulário
     Private istr_View_Name As String = String.Empty                             'View auxiliar para preenchimento de camos do formulário
     Private ICtrl_Fields_Control_Search() As Control = Nothing                  'Campos de pesquisa, fora do grupo principal
-    Private icls_Parameters_Forms As Clas_Forms.Call_Forms = Nothing           'Parametros do formulário
+    Private icls_Parameters_Forms As New Clas_Forms.Call_Forms                 'Parametros do formulário
 
 #End Region
 
@@ -41,13 +41,15 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
             istr_criterion_owner = IIf(IsNothing(Parameters_Forms.Criterion_Owner), "", Parameters_Forms.Criterion_Owner)
         End If
 
-        ' Initialize form controls list on a separate thread
+        ' Initialize form controls list on a separate thread; New waits for it, so the list is
+        ' ready before Load and no control is walked while the UI thread runs.
         Dim nTThread As Thread = New Thread(AddressOf Initialize_Controls)
 
         ' A background thread does not keep the process running if the application exits before
         ' the field list is built.
         nTThread.IsBackground = True
         nTThread.Start()
+        nTThread.Join()
     End Sub
 
     ''' <summary>
@@ -779,7 +781,7 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
                 End With
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Erro: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -33,8 +33,8 @@ Public Module Mod_Export_Shp
 
 
     ''' <summary>
-    ''' Exports only when the chosen file ends in ".shp", in any letter case; other names and all
-    ''' errors pass silently.
+    ''' Exports only when the chosen file ends in ".shp", in any letter case; other names pass
+    ''' silently, and an error is shown to the user.
     ''' </summary>
     Public Sub Export_Shp(ByRef pgis As TGIS_ViewerWnd)
 
@@ -75,7 +75,7 @@ Public Module Mod_Export_Shp
                         layer.ImportLayer(DirectCast(pgis.[Get](""), TGIS_LayerVector), ext, shapeType, "", removeAttributes)
 
                     Catch ex As Exception
-
+                        MessageBox.Show("Erro: " & ex.Message, Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
 
                 End If
@@ -83,7 +83,7 @@ Public Module Mod_Export_Shp
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("Erro: " & ex.Message, Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

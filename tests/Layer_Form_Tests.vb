@@ -35,6 +35,17 @@ Public Class Layer_Form_Tests
     End Sub
 
     <Test>
+    Public Sub A_Form_Made_Without_Parameters_Has_Its_Field_List_And_Closes_Under_An_Owner()
+        For Each Make In New Func(Of Form)() {Function() New Frm_Cadastro_Cnf_Layer(), Function() New Frm_Cadastro_Cnf_Layer_Rules(), Function() New Frm_Cadastro_Cnf_Layer_Criterions(), Function() New Frm_Cadastro_Cnf_Layer_Dsh()}
+            Dim Made = Make()
+            Dim Fields = Made.GetType().GetField("ICtrl_Fields_Control_Search", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Made)
+            Assert.That(Fields, [Is].Not.Null, Made.Name & ": the field list is ready when New returns")
+            Made.Show(Main)
+            Assert.DoesNotThrow(Sub() Made.Close(), Made.Name)
+        Next
+    End Sub
+
+    <Test>
     Public Sub New_Then_Save_Inserts_Then_Updates()
         Tool(Form, "Tsp_Barra_Opcoes_Tsb_Novo").PerformClick()
         Assert.That(Tool(Form, "Tsp_Barra_Opcoes_Tsb_Novo").Text, [Is].EqualTo("&Cancelar"))

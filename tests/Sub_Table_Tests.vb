@@ -93,6 +93,8 @@ Public Class Sub_Table_Tests
         Tool(Form, "Tsp_Barra_Opcoes_Tsb_Salvar").PerformClick()
         Assert.That(Scalar("SELECT filter FROM cnf_layer_criterions WHERE id = 1"), [Is].EqualTo(Filter))
 
+        Ctl(Of DateTimePicker)(Form, "Dtp_Value").Value = New DateTime(2026, 12, 15, 15, 30, 0)
+        Assert.That(Ctl(Of DateTimePicker)(Form, "Dtp_Value").Text, [Is].EqualTo("15/12/2026 15:30:00"), "an afternoon time shows as such")
         Ctl(Of Button)(Form, "Btn_Clear_Filter").PerformClick()
         Assert.That(Ctl(Of TextBox)(Form, "Txt_Filter").Text, [Is].Empty)
         Tool(Form, "Tsp_Barra_Opcoes_Tsb_Primeiro").PerformClick()
