@@ -40,12 +40,4 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
     Friend WithEvents Txt_Mk_Color As System.Windows.Forms.TextBox
     Friend WithEvents Gbx_Cnf_Layer_Dsh_Params As System.Windows.Forms.GroupBox
     Friend WithEvents Lbl_Info As System.Windows.Forms.Label
-
-   ''' <summary>
-   ''' This array is declared without bounds, so it stays Nothing, not an empty array, until it is
-   ''' assigned. Calling Length or running For Each over it before then raises a
-   ''' NullReferenceException.
-   ''' </summary>
-   Private ICtrl_Fields_Control_Search() As System.Windows.Forms.Control
-   Private icls_Parameters_Forms As Falcon_Dic.Clas_Forms.Call_Forms
 End Class

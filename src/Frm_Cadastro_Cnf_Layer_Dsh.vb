@@ -16,6 +16,13 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
     Private istr_View_Name As String = String.Empty                            ' Nome da view
     Private istr_table_layer As String = String.Empty                          ' Tabela de layers usada
     Private istr_view_layer As String = String.Empty                           ' View de layers usada
+    ''' <summary>
+    ''' This array is declared without bounds, so it stays Nothing, not an empty array, until it is
+    ''' assigned. Calling Length or running For Each over it before then raises a
+    ''' NullReferenceException.
+    ''' </summary>
+    Private ICtrl_Fields_Control_Search() As System.Windows.Forms.Control
+    Private icls_Parameters_Forms As Falcon_Dic.Clas_Forms.Call_Forms
 #End Region
 
 #Region "Class Init"
