@@ -8,7 +8,7 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
     'Variáveis globais
 
 
-#Region "Updoen: Eventos dos controles"
+#Region "Eventos dos controles"
     '-------------------------------------------------
     'Nome: Txt_Id_LostFocus
     'Objetivo: Executar a rotinas ao sair o focus do controle
@@ -101,10 +101,10 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
     End Sub
 
     '-------------------------------------------------
-    'Nome: Txt_UId_KeyPress
+    'Nome: Txt_Id_KeyPress
     'Objetivo: Executar a rotinas para permitir inserir somente números no controle.
     '-------------------------------------------------
-    Private Sub Txt_UId_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress, Txt_Lb_Font_Size.KeyPress, Txt_Id_Cnf_Layer_Rules.KeyPress, Txt_Id_Cnf_Layer.KeyPress
+    Private Sub Txt_Id_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress, Txt_Lb_Font_Size.KeyPress, Txt_Id_Cnf_Layer_Rules.KeyPress, Txt_Id_Cnf_Layer.KeyPress
 
         ' Id and font-size boxes pass no extra allowed character, unlike the width and size boxes
         ' below, which also allow "-".
@@ -113,10 +113,10 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
     End Sub
 
     '-------------------------------------------------
-    'Nome: Txt_Id_KeyPress
+    'Nome: Other_Fields_Integer_KeyPress
     'Objetivo: Executar a rotinas para permitir inserir somente números no controle.
     '-------------------------------------------------
-    Private Sub Txt_Id_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Ln_Width.KeyPress, Txt_Ln_SmartSize.KeyPress, Txt_Mk_Size.KeyPress, Txt_Mk_OutLineWidth.KeyPress
+    Private Sub Other_Fields_Integer_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Ln_Width.KeyPress, Txt_Ln_SmartSize.KeyPress, Txt_Mk_Size.KeyPress, Txt_Mk_OutLineWidth.KeyPress
 
         Integer_Only(e.KeyChar, "-"c)
 
@@ -165,11 +165,11 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
                     ' The search button is found by naming convention: the id-box prefix in the
                     ' text box name is replaced by the button prefix. If several controls match,
                     ' the last Button wins. If none match, Nothing is passed on.
-                    Dim Cil_Ctrls() As Control = Controls.Find(.Name.ToString.Replace(CO_TextBox_Id, CO_Button_Search), True)
+                    Dim Ctrls_Found() As Control = Controls.Find(.Name.ToString.Replace(CO_TextBox_Id, CO_Button_Search), True)
 
-                    For i As Integer = 0 To Cil_Ctrls.Length - 1
+                    For i As Integer = 0 To Ctrls_Found.Length - 1
 
-                        Dim btn As Button = Cil_Ctrls(i)
+                        Dim btn As Button = Ctrls_Found(i)
                         If TypeOf btn Is Button Then Btn_Search = btn
 
                     Next
@@ -304,7 +304,7 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
     End Sub
 #End Region
 
-#Region "Updoen: Localizações"
+#Region "Localizações"
     '-------------------------------------------------
     'Nome: Turn_On_Off_Sub_Tables
     '-------------------------------------------------
@@ -334,24 +334,24 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
     '-------------------------------------------------
     Public Sub Localizar(ByVal Id As Double, Optional ByVal Navigate_Type As String = "")
 
-        Dim Index As Integer = -1
+        Dim int_Result As Integer = -1
 
         ' Turns off the focus and text handlers while Search fills the form, so loaded values
         ' don't start another lookup or get reformatted. It is set back to True at the end.
         ibln_control_search = False
         ' The view is queried when a view name is set, otherwise the table.
-        Index = Search(Me, ICtrl_Fields_Control_Search, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name, istr_View_Name), Id, istr_criterion_owner, Navigate_Type, "", False)
+        int_Result = Search(Me, ICtrl_Fields_Control_Search, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name, istr_View_Name), Id, istr_criterion_owner, Navigate_Type, "", False)
 
-        If Index > -1 Then
+        If int_Result > -1 Then
 
             ' On 1 the loaded id becomes the reference for the next LostFocus comparison. On 0 the
             ' id box is reset and refocused if it is enabled. A negative result leaves the toolbar
             ' buttons unchanged.
-            If Index = 1 Then
+            If int_Result = 1 Then
                 idbl_ctrl_ids = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
                 Cbx_Colors_Set_SelectIndex()
 
-            ElseIf Index = 0 Then
+            ElseIf int_Result = 0 Then
 
                 If Txt_Id.Enabled = True Then
                     ' Setting the text fires Txt_Id_TextChanged, which unlocks the layer and rule
@@ -366,7 +366,7 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
             'Configurar Botões de Registro.
             Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Localizar.Text, True)
 
-        End If 'If Index > -1 Then
+        End If 'If int_Result > -1 Then
 
         ' With an owner criterion the id box is disabled after every search. Its LostFocus and
         ' KeyDown handlers then skip it, because they require Enabled.
@@ -388,9 +388,9 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
 
         ' Backticks are removed only to find the controls by name. The quoted name is still passed
         ' to the search.
-        Dim ICtrl_Fields_Control_Search_Cnf_Layer_Rules() As Control = Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", ""), True, "", True, True, True, False, "")
+        Dim Ctrl_Fields_Sub_Table() As Control = Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", ""), True, "", True, True, True, False, "")
 
-        Search_Sub_Table_Default(Id, Table_Name, ICtrl_Fields_Control_Search_Cnf_Layer_Rules, "", CO_Navigate_Broad, "", "", Nothing)
+        Search_Sub_Table_Default(Id, Table_Name, Ctrl_Fields_Sub_Table, "", CO_Navigate_Broad, "", "", Nothing)
 
     End Sub
 #End Region
