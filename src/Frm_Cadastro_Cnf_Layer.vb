@@ -286,18 +286,18 @@ Public Class Frm_Cadastro_Cnf_Layer
     Private Sub Tsp_Barra_Opcoes_Tsb_Salvar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Salvar.Click
         ' Save returns 1 when saved and 2 when the record exists but is deactivated. Any other
         ' value leaves the toolbar as it was.
-        Dim Save As Integer = -1
+        Dim int_Save As Integer = -1
         ' A non-numeric code is sent as 0.
         Dim dblId As Double = Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
         ' Gravação do registro
-        Save = Mod_Query.Save( _
+        int_Save = Mod_Query.Save( _
                                 Me _
                                 , istr_table_name _
                                 , dblId)
         ' Ajuste de tarja de novo registro - conforme tratamento 
-        If Save = 1 Then
+        If int_Save = 1 Then
             Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text)
-        ElseIf Save = 2 Then
+        ElseIf int_Save = 2 Then
             ' Reativação de cadastro desativado
             If MessageBox.Show("Este registro está desativado." & vbNewLine & _
                                "Deseja reativar este registro?", Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then

@@ -159,17 +159,17 @@ Partial Public Class Frm_Cadastro_Cnf_Layer_Dsh
         ' ----------------------------------------------------------------------------------------------------
         ' Grava as informaçoes na tabela.
         ' ----------------------------------------------------------------------------------------------------
-        Dim int_Save_Rule As Integer = -1
+        Dim int_Save As Integer = -1
         ' Txt_Id "15" gives 15. Empty or non-numeric text gives 0, which is what Save receives as
         ' the Id.
         Dim dbl_Id_Tmp As Double = Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
-        int_Save_Rule = Mod_Query.Save(Me, istr_Table_Name, dbl_Id_Tmp, False, Nothing, Nothing, Nothing, Nothing, "", "", True)
+        int_Save = Mod_Query.Save(Me, istr_Table_Name, dbl_Id_Tmp, False, Nothing, Nothing, Nothing, Nothing, "", "", True)
 
         ' 1 means saved. 2 means the record exists but is disabled, and only then is reactivation
         ' offered, defaulting to No. Any other result changes nothing on screen.
-        If int_Save_Rule = 1 Then
+        If int_Save = 1 Then
             Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
-        ElseIf int_Save_Rule = 2 Then
+        ElseIf int_Save = 2 Then
             If MessageBox.Show("Este registro está desativado." & vbCrLf & "Deseja reativar este registro?", Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 ' Buttons are reset only if reactivation succeeds. Answering No, or a failed
                 ' reactivation, leaves the form as it was.

@@ -312,18 +312,18 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
     End Sub
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Salvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Salvar.Click
-        Dim ibln_success As Integer = -1
+        Dim iint_success As Integer = -1
         ' A non-numeric id is saved as 0.
         Dim idbl_Id As Double = IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)
 
-        ibln_success = Mod_Query.Save(Me, istr_Table_Name, idbl_Id, False, Nothing, Nothing, Nothing, Nothing, "", "", True)
+        iint_success = Mod_Query.Save(Me, istr_Table_Name, idbl_Id, False, Nothing, Nothing, Nothing, Nothing, "", "", True)
 
         ' 1 means saved. 2 means the id belongs to a deactivated record, which the user may
         ' reactivate. Any other value leaves the form as it is.
-        If ibln_success = 1 Then
+        If iint_success = 1 Then
             Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         Else
-            If ibln_success = 2 Then
+            If iint_success = 2 Then
                 ' Button2 makes "No" the default, so pressing Enter does not reactivate.
                 If MessageBox.Show("Este registro está desativado." + vbCrLf +
                                    "Deseja reativar este registro?", Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
@@ -368,7 +368,7 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
 #Region "Barra de Sub-Opções"
 
     Private Sub Tsp_Barra_Sub_Opcoes_Tsb_Incluir_Click(sender As System.Object, e As System.EventArgs) Handles Tsp_Barra_Sub_Opcoes_Tsb_Incluir.Click
-        Dim ibln_success As Integer = -1
+        Dim iint_success As Integer = -1
 
         ' Check if Txt_Id is a valid number greater than 0
         If IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0) > 0 Then
@@ -376,10 +376,10 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
             ' above 0). The panel fields are filled by clicks on Dwg_Columns, Dwg_Values and the
             ' operator buttons. Txt_Id_Cnf_Layer_Rules receives Txt_Id only when a column is
             ' clicked.
-            ibln_success = Mod_Query.Save_Det(Pnl_Cnf_Layer_Rules_Det, CO_Table_Cnf_Layer_Rules_Det, Txt_Id_Cnf_Layer_Rules.Text, Clas_Main.Integracao.BD_Falcon, False)
+            iint_success = Mod_Query.Save_Det(Pnl_Cnf_Layer_Rules_Det, CO_Table_Cnf_Layer_Rules_Det, Txt_Id_Cnf_Layer_Rules.Text, Clas_Main.Integracao.BD_Falcon, False)
 
             ' If saving is successful, load Cnf_Layer_Rules_Det
-            If ibln_success = 1 Then
+            If iint_success = 1 Then
                 ' The grid is reloaded only on success, so a failed save leaves the panel fields
                 ' in place for another try.
                 Load_Cnf_Layer_Rules_Det()
@@ -433,7 +433,7 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
 #Region "Barra de Operadores"
 
     Private Sub Tsp_Barra_Operadores_Tsb_Carregar_Click(sender As System.Object, e As System.EventArgs) Handles Tsp_Barra_Operadores_Tsb_Carregar.Click
-        Dim istr_table_name As String = String.Empty
+        Dim istr_values_table As String = String.Empty
         Dim idgc_selected_rows As DataGridViewSelectedRowCollection = Dwg_Columns.SelectedRows
 
         ' This needs exactly one selected column. With none, the values grid keeps its previous
@@ -441,12 +441,12 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
         If idgc_selected_rows.Count = 1 Then
             ' Column names follow "id_<table>", so removing "id_" gives the table to list: "id_x"
             ' loads table "x". Replace removes every "id_" in the name, not only the prefix.
-            istr_table_name = idgc_selected_rows(0).Cells("column_name").Value.ToString().Replace("id_", "")
+            istr_values_table = idgc_selected_rows(0).Cells("column_name").Value.ToString().Replace("id_", "")
             ' The grid is renamed "Dwg_" plus the table, the same name-to-table pattern this form
             ' uses for Dwg_Cnf_Layer_Rules_Det.
-            Dwg_Values.Name = "Dwg_" + istr_table_name.Replace("`", "")
+            Dwg_Values.Name = "Dwg_" + istr_values_table.Replace("`", "")
 
-            Mod_DataGrid.Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Values}, Mod_Business_Rules.Get_Crietrion_Plot_Active_Generic(), Nothing, False, Nothing, Clas_Main.Integracao.BD_Falcon, False, Mod_Search_Setting.SS_Required, False)
+            Mod_DataGrid.Load_Sub_Tables_DataGridView(istr_values_table, {Dwg_Values}, Mod_Business_Rules.Get_Crietrion_Plot_Active_Generic(), Nothing, False, Nothing, Clas_Main.Integracao.BD_Falcon, False, Mod_Search_Setting.SS_Required, False)
         End If
 
         idgc_selected_rows = Nothing
@@ -472,20 +472,20 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
 #Region "Cadastro Sub-Tabelas"
 
     Private Sub Btn_Cadastro_Sub_Tabelas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Cadastro_Cnf_Layer.Click
-        Dim nClls_Parameters_Forms As New Clas_Forms.Call_Forms
-        Dim ctl_control_control As TextBox = Nothing
+        Dim nCls_Parameters_Forms As New Clas_Forms.Call_Forms
+        Dim ctl_control_text_id As TextBox = Nothing
 
         ' The id text box is found by swapping the button prefix for the text box prefix in the
         ' button's name. The last match is used, and a non-numeric id is passed as 0.
-        For Each ctl_control_objct As TextBox In Me.Controls.Find(sender.Name.ToString().Replace(CO_Button_Registration, CO_TextBox_Id), True)
-            If TypeOf ctl_control_objct Is TextBox Then
-                ctl_control_control = ctl_control_objct
+        For Each ctl_control_object As TextBox In Me.Controls.Find(sender.Name.ToString().Replace(CO_Button_Registration, CO_TextBox_Id), True)
+            If TypeOf ctl_control_object Is TextBox Then
+                ctl_control_text_id = ctl_control_object
             End If
         Next
 
-        nClls_Parameters_Forms.Id = IIf(IsNumeric(ctl_control_control.Text), ctl_control_control.Text, 0)
+        nCls_Parameters_Forms.Id = IIf(IsNumeric(ctl_control_text_id.Text), ctl_control_text_id.Text, 0)
 
-        Mod_Forms.Call_Form(Me, sender, nClls_Parameters_Forms)
+        Mod_Forms.Call_Form(Me, sender, nCls_Parameters_Forms)
     End Sub
 
     Private Sub Btn_Reg_Navega_Sub_Tabelas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Reg_Pri_Cnf_Layer.Click, Btn_Reg_Ant_Cnf_Layer.Click, Btn_Reg_Prox_Cnf_Layer.Click, Btn_Reg_Ult_Cnf_Layer.Click
@@ -746,27 +746,27 @@ Public Class Frm_Cadastro_Cnf_Layer_Rules
 
     Private Sub Load_Table_Fields_Layer()
         ' Variável para armazenar o nome da tabela
-        Dim istr_table_name As String = String.Empty
+        Dim istr_table_layer As String = String.Empty
         ' Variável para armazenar o nome da view da tabela
-        Dim istr_view_name As String = String.Empty
+        Dim istr_view_layer As String = String.Empty
 
         Try
             ' Verificação do not is null
             If IIf(IsNumeric(Txt_Id_Cnf_Layer.Text), Txt_Id_Cnf_Layer.Text, 0) > 0 Then
                 ' Obter o nome da nova tabela para construção das colunas
-                istr_table_name = Mod_Hand.Get_Value_Field_Table("`table_layer`", CO_Table_Cnf_Layer, "`id` = " & CDbl(Txt_Id_Cnf_Layer.Text), "", Clas_Main.Integracao.BD_Falcon, False, True)
+                istr_table_layer = Mod_Hand.Get_Value_Field_Table("`table_layer`", CO_Table_Cnf_Layer, "`id` = " & CDbl(Txt_Id_Cnf_Layer.Text), "", Clas_Main.Integracao.BD_Falcon, False, True)
 
                 ' Verificar se existe uma view para a tabela
-                istr_view_name = "`vw_" + istr_table_name.Replace("`", "") + "`"
+                istr_view_layer = "`vw_" + istr_table_layer.Replace("`", "") + "`"
 
                 ' The layer's table_layer value names the table whose columns are listed. Its
                 ' "vw_" view is used instead when one exists.
-                If Mod_Structure_Table.Valid_Table_Exists(istr_view_name, "") = False Then
-                    istr_view_name = String.Empty
+                If Mod_Structure_Table.Valid_Table_Exists(istr_view_layer, "") = False Then
+                    istr_view_layer = String.Empty
                 End If
 
                 ' Inicializar a DataGridView Dwg_Columns
-                Initialize_Dwg_Columns(IIf(istr_view_name.Trim().Length() > 0, istr_view_name, istr_table_name))
+                Initialize_Dwg_Columns(IIf(istr_view_layer.Trim().Length() > 0, istr_view_layer, istr_table_layer))
             Else
                 ' A layer id of 0 or a non-numeric one empties the grid, both rows and columns.
                 With Dwg_Columns
