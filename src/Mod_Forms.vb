@@ -11,8 +11,8 @@ Public Module Mod_Forms
     ''' </summary>
     Public Sub Call_Form(ByRef Form_Owner As Form, ByRef sender As Object, ByVal Parameters_Forms As Clas_Forms.Call_Forms)
 
-        ' Always overwritten by Define_Form, with a concrete form or Nothing.
-        Dim List_of_Forms As Form = New Form
+        ' Set by Define_Form, with a concrete form or Nothing.
+        Dim Called_Form As Form = Nothing
 
         Dim Form_Name_Get As String
 
@@ -20,12 +20,12 @@ Public Module Mod_Forms
         Form_Name_Get = Get_Form_Name(sender, Parameters_Forms).ToString.Replace("_Dmv", "")
 
         'Define o Form  
-        Define_Form(List_of_Forms, Form_Name_Get, Parameters_Forms)
+        Define_Form(Called_Form, Form_Name_Get, Parameters_Forms)
 
         'teste de instancia do form
-        If Not List_of_Forms Is Nothing Then
+        If Not Called_Form Is Nothing Then
             'Mostra o formulario chamado
-            List_of_Forms.Show(Form_Owner) ' == Chamada Sem Modal !!
+            Called_Form.Show(Form_Owner) ' == Chamada Sem Modal !!
 
             If Not Parameters_Forms.Method_Add_Form_List Is Nothing Then
 
@@ -33,7 +33,7 @@ Public Module Mod_Forms
 
                     ' Late-bound call to the owner method named in Method_Add_Form_List, passing
                     ' the new form; a misspelled name fails only at run time.
-                    CallByName(Form_Owner, Parameters_Forms.Method_Add_Form_List, CallType.Method, List_of_Forms)
+                    CallByName(Form_Owner, Parameters_Forms.Method_Add_Form_List, CallType.Method, Called_Form)
 
                 End If
             End If
@@ -42,7 +42,7 @@ Public Module Mod_Forms
     End Sub
 
 
-#Region "Teste da Proc"
+#Region "Definição do Form"
 
 
     Private Sub Define_Form(ByRef Form_Define As Form, ByVal Form_Name As String, ByVal Parameters_Forms As Clas_Forms.Call_Forms)
@@ -72,20 +72,18 @@ Public Module Mod_Forms
     Private Function Get_Form_Name(ByRef sender As Object, ByVal Parameters_Forms As Clas_Forms.Call_Forms)
 
         Dim Table_Name_Remove_Aspas As String = Normalize_Table_Name(sender.Name.ToString).ToLower
-        Dim FirstCharToUpper As String = "Frm_Cadastro_" & Get_First_ToUpper(Table_Name_Remove_Aspas, False)
-        Dim FirstCharToSin As String
+        Dim Form_Name As String = "Frm_Cadastro_" & Get_First_ToUpper(Table_Name_Remove_Aspas, False)
 
         If IsNothing(Parameters_Forms.Rule_Alias) = False Then
             If Parameters_Forms.Rule_Alias.Trim.Length > 0 Then
                 ' Replace drops the alias wherever it occurs in the name, not only at the end, and
                 ' matches case exactly.
-                FirstCharToSin = FirstCharToUpper.Replace(Parameters_Forms.Rule_Alias, "")
-                FirstCharToUpper = FirstCharToSin
+                Form_Name = Form_Name.Replace(Parameters_Forms.Rule_Alias, "")
 
             End If
         End If
 
-        Return FirstCharToUpper
+        Return Form_Name
 
     End Function
 
