@@ -41,7 +41,7 @@ Public Module Mod_Export_Shp
         Dim layer As TGIS_LayerVector = Nothing
         Dim ext As TGIS_Extent = New TGIS_Extent()
         Dim shapeType As TGIS_ShapeType = Nothing
-        Dim removeAttributes As [Boolean] = Nothing
+        Dim removeAttributes As Boolean = Nothing
 
         Dim dlgSave As System.Windows.Forms.FileDialog = New System.Windows.Forms.SaveFileDialog()
         Dim ext_shp As String = String.Empty
@@ -61,7 +61,6 @@ Public Module Mod_Export_Shp
                     Cs_Type()
 
                     layer = New TGIS_LayerSHP()
-                    shapeType = TGIS_ShapeType.Point
                     ' Whole-world extent, so no shape is left out for lying outside an area.
                     ext = TGIS_Utils.GisWholeWorld()
                     removeAttributes = False
